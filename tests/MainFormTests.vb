@@ -11,9 +11,9 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub PingsTheSiteInTheBox()
+        Global.My.MySettings.Default.SiteToPing = "127.0.0.1"
         Using form As New MainForm()
             form.Show()
-            form.SiteTextBox.Text = "127.0.0.1"
             form.PingButton.PerformClick()
             Assert.StartsWith("Success", form.StatusLabel.Text)
             form.SiteTextBox.Text = "nosuchhost.invalid"
